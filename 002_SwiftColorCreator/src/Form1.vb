@@ -335,14 +335,12 @@ Public Class Form1
         MyColor.AnyColor = True
         MyColor.FullOpen = True
 
-        ' Only OK repaints the sample here. The code below runs whatever the result.
-        If MyColor.ShowDialog = Windows.Forms.DialogResult.OK Then
-            RichTextBox1.BackColor = MyColor.Color
-            RichTextBox1.ForeColor = MyColor.Color
-        End If
+        ' Cancel leaves the channels, boxes, CSS, sample and arrows as they were.
+        If MyColor.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        RichTextBox1.BackColor = MyColor.Color
+        RichTextBox1.ForeColor = MyColor.Color
 
-        ' If the dialog was cancelled, Color still holds the background it was opened with. Text
-        ' and background both start from this one color, so the sample text cannot be read until
+        ' Text and background both start from this one color, so the sample text cannot be read until
         ' Lighter or Darker separates them.
         Dim Selected As Color = MyColor.Color
         redtext = Selected.R
