@@ -209,8 +209,7 @@ Public Class Form1
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' An empty box counts as 0 and 0 is written back, so the IsNumeric check below passes.
-        Dim MyCheck As Boolean = String.IsNullOrEmpty(TextBox11.Text)
-        If MyCheck = True Then
+        If String.IsNullOrEmpty(TextBox11.Text) Then
             redtext = 0
             TextBox11.Text = 0
         End If
@@ -223,8 +222,7 @@ Public Class Form1
             TextBox11.Text = redtext
         End If
 
-        MyCheck = String.IsNullOrEmpty(TextBox10.Text)
-        If MyCheck = True Then
+        If String.IsNullOrEmpty(TextBox10.Text) Then
             greentext = 0
             TextBox10.Text = 0
         End If
@@ -234,8 +232,7 @@ Public Class Form1
             TextBox10.Text = greentext
         End If
 
-        MyCheck = String.IsNullOrEmpty(TextBox9.Text)
-        If MyCheck = True Then
+        If String.IsNullOrEmpty(TextBox9.Text) Then
             bluetext = 0
             TextBox9.Text = 0
         End If
@@ -253,8 +250,7 @@ Public Class Form1
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         ' Same rules as Button5_Click, applied to the background boxes.
-        Dim MyCheck As Boolean = String.IsNullOrEmpty(TextBox12.Text)
-        If MyCheck = True Then
+        If String.IsNullOrEmpty(TextBox12.Text) Then
             redbg = 0
             TextBox12.Text = 0
         End If
@@ -264,8 +260,7 @@ Public Class Form1
             TextBox12.Text = redbg
         End If
 
-        MyCheck = String.IsNullOrEmpty(TextBox13.Text)
-        If MyCheck = True Then
+        If String.IsNullOrEmpty(TextBox13.Text) Then
             greenbg = 0
             TextBox13.Text = 0
         End If
@@ -275,8 +270,7 @@ Public Class Form1
             TextBox13.Text = greenbg
         End If
 
-        MyCheck = String.IsNullOrEmpty(TextBox14.Text)
-        If MyCheck = True Then
+        If String.IsNullOrEmpty(TextBox14.Text) Then
             bluebg = 0
             TextBox14.Text = 0
         End If
